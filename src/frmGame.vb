@@ -19,12 +19,13 @@ Public Class frmGame
     Private Sub pbAsk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbAsk.Click
         ' ********************************* RANDOM SECOND SELECTOR *************************
         Dim Second As String = DateTime.Now.Second
+        Dim PreviousAnswer As System.Drawing.Image = pbAnswer.Image
 
         ' ************************** display answer into response hourglass ***************
         If Second = "1" Then
             ' The second is stored as a string with no leading zero, giving "0" to "59". Seconds 1
             ' to 30 map straight to H1 to H30. Clone gives the answer box its own copy of the
-            ' image rather than the H picture's instance.
+            ' image rather than the H picture's instance; the copy it showed before is disposed below.
             pbAnswer.Image = H1.Image.Clone
         ElseIf Second = "2" Then
             pbAnswer.Image = H2.Image.Clone
@@ -150,6 +151,7 @@ Public Class frmGame
             ' Second 0 closes the cycle on H30, so every second from 0 to 59 selects a picture.
             pbAnswer.Image = H30.Image.Clone
         End If
+        PreviousAnswer.Dispose()
         pbAnswer.SendToBack()
         ' Bringing the answer box to the front lifts it above the background and the overlapping H
         ' pictures, so the chosen answer becomes visible.
